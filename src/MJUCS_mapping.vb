@@ -1,0 +1,3 @@
+Partial Public Class MJUCS_mapping
+
+End Class
